@@ -113,9 +113,9 @@ Partial Public Class Form1
         If Ports.Length > 0 Then
             Dim i As Integer
             For i = 0 To Ports.Length - 1
-                ' Every port name must be "COM" followed by digits, or CInt throws. Single-digit
-                ' names get a space ("COM 2") so the plain string sort puts them ahead of "COM10".
-                If CInt(Ports(i).Substring(3)) < 10 Then
+                ' COM names with one digit get a space ("COM 2") so the plain string sort puts them
+                ' ahead of "COM10". Other names, such as /dev/ttyUSB0 under Mono, stay as they are.
+                If Ports(i).StartsWith("COM") AndAlso CInt(Ports(i).Substring(3)) < 10 Then
                     Ports(i) = "COM " & Ports(i).Substring(3)
                 End If
             Next
@@ -125,7 +125,7 @@ Partial Public Class Form1
             Dim j As Integer
             For j = 0 To Ports.Length - 1
                 ' Strips the padding space again after sorting: "COM 2" becomes "COM2".
-                Ports(j) = "COM" & Ports(j).Substring(3).Trim
+                If Ports(j).StartsWith("COM") Then Ports(j) = "COM" & Ports(j).Substring(3).Trim
             Next
         End If
 
@@ -139,7 +139,7 @@ Partial Public Class Form1
     End Sub
 
 
-    Private Sub Form1_Load(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Form1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Write_log_box_and_file("Load Programm" + vbNewLine)
 
@@ -710,7 +710,7 @@ Partial Public Class Form1
         TabControl_Logger_time_start.TabPages.Remove(TabPage_time_start)
     End Sub
 
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         Erase_struckture_and_Display()
     End Sub
 
