@@ -375,6 +375,7 @@ Partial Public Class Form1
                         ' TimeoutException. The line is 8 data bits, no parity, 1 stop bit.
                         .WriteTimeout = 1000
                         .ReadTimeout = 1000
+                        .Encoding = System.Text.Encoding.GetEncoding(1252)
                         SerialPort1.DtrEnable = True
 
                         Flag_Port_is_close = False
@@ -568,7 +569,8 @@ Partial Public Class Form1
         End If
 
         ' Frame order is bytes 1 to 6, then CRC LSB, then CRC MSB. Write(String) encodes through
-        ' SerialPort1.Encoding, which sets the bytes on the wire for characters above 127.
+        ' SerialPort1.Encoding; Set_port_serial_values sets code page 1252, so Chr(0..255) goes
+        ' out as the bytes 0 to 255.
         acht_bytes_as_string = Zahl_als_ascii_type_val_1 + _
                           Zahl_als_ascii_type_val_2 + _
                           Zahl_als_ascii_type_val_3 + _

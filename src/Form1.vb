@@ -392,18 +392,18 @@ Partial Public Class Form1
     Dim Maximum_data_length_int As Integer
 
     Dim RS232_Buffersize As Integer
-    Dim Rec_data_time_grid_integer() As Integer
+    Dim Rec_data_time_grid_integer(85) As Integer
     Dim Rec_data_byte() As Integer
     Dim Char_type_message_start_str_gl As String
     Dim Logger_timestamp_long As Long
-    Dim Serialnumber_bytes_gl() As Byte
+    Dim Serialnumber_bytes_gl(6) As Byte
 
     Dim Zeichenfolge_enthalten_bol_loc As Boolean
 
     Dim Empfang_string As String
     Dim Return_values_str_gl() As String
-    Dim Zielarray_str() As String
-    Dim Zielarray_int_glo() As Integer
+    Dim Zielarray_str(222) As String
+    Dim Zielarray_int_glo(222) As Integer
     Dim Zielarray_index_length As Integer
     Dim No_data_inside_string_bol As Boolean
     ''' <summary>
@@ -427,8 +427,8 @@ Partial Public Class Form1
 
     ''' <summary>
     ''' Command codes are plain constants rather than an enumeration, typed Integer from their
-    ''' literals. The values are not contiguous (36, 40 and 42 are absent, for example), so a new
-    ''' code must not reuse a number already listed.
+    ''' literals. The values are not contiguous, so a new code must not reuse a number already
+    ''' listed.
     ''' </summary>
     Const Cmd_all_dev_send_me_a_replay = 1
     Const Cmd_sel_dev_send_me_a_replay = 2
@@ -436,10 +436,13 @@ Partial Public Class Form1
     Const cmd_read_time_grid = 33
     Const Cmd_read_time_grid_without_bussy = 34
     Const Cmd_read_immediately = 35
+    Const Cmd_set_logger_clock = 36
     Const cmd_all_device_tara = 37
     Const Cmd_read_time_grid_logging = 38
     Const Cmd_read_time_grid_log_wo_busy = 39
+    Const Cmd_erase_logged_data = 40
     Const cmd_all_device_reset = 41
+    Const Cmd_set_logger_baudrate = 42
     Const cmd_all_device_new_avg = 43
     Const Cmd_sel_device_hold_on = 44
     Const Cmd_sel_dev_set_excel_debug_type = 45
@@ -474,7 +477,7 @@ Partial Public Class Form1
     Dim Counter_write_data_for_device_x() As Long
     Dim programm_in_place_x As Long
     Dim Calibration_status_dev_x As Long
-    Dim Adress_beginn() As Long
+    Dim Adress_beginn(50) As Long
     Dim Strange_bytes_counts As Long
     Dim Wartezeit_vorgegeben As Integer
     Dim Wartezeit_flash_timeout As Integer
@@ -794,7 +797,7 @@ Partial Public Class Form1
     Dim lengh As Long
     Dim RAS232_reading_lengh As Long
 
-    Dim Rec_data() As Single
+    Dim Rec_data(70) As Single
 
     ''' <summary>
     ''' COM port numbers are limited to the range 1 to 15.

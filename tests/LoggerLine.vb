@@ -1,0 +1,58 @@
+Imports System.IO
+
+' Starts the logger stand-in (stubs/logger/start-logger.sh) once for the tests that talk to it.
+Public Class Logger_line_fixture
+    Implements IDisposable
+
+    Public Const Program_port As String = "/dev/ttyUSB0"
+    Public ReadOnly Output_file As String = Path.GetTempFileName()
+
+    Public Sub New()
+        Dim Folder As String = AppDomain.CurrentDomain.BaseDirectory
+        Do Until Directory.Exists(Path.Combine(Folder, "stubs"))
+            Folder = Path.GetDirectoryName(Folder.TrimEnd("/"c))
+        Loop
+        Process.Start("bash", "-c ""exec '" + Folder + "/stubs/logger/start-logger.sh' LG12345 " + Program_port + " > '" + Output_file + "' 2>&1""")
+        For Wait_loops As Integer = 1 To 300
+            If Output().Contains("baud 9600") Then Exit For
+            Threading.Thread.Sleep(100)
+        Next
+    End Sub
+
+    Public Function Output() As String
+        Using Reader As New StreamReader(New FileStream(Output_file, FileMode.Open, FileAccess.Read, FileShare.ReadWrite))
+            Return Reader.ReadToEnd()
+        End Using
+    End Function
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Process.Start("pkill", "-f logger-standin-ttyUSB0").WaitForExit()
+    End Sub
+
+End Class
+
+<CollectionDefinition("Logger line")>
+Public Class Logger_line_collection
+    Implements ICollectionFixture(Of Logger_line_fixture)
+End Class
+
+Public Module Form_helpers
+
+    ' The program's main window, shown, with the stand-in's port chosen on the OPTIONS tab.
+    Public Function Shown_form() As Form1
+        Dim Main_form As New Form1()
+        Main_form.Show()
+        Main_form.ComboBox_Ports_aviable.SelectedItem = Logger_line_fixture.Program_port
+        Return Main_form
+    End Function
+
+    ' Raises Click as a user's click does, also for controls on tabs that are not shown.
+    Public Sub Click(ByVal Clicked As Control)
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Clicked, {EventArgs.Empty})
+    End Sub
+
+    Public Function Form_field(ByVal Main_form As Form1, ByVal Field_name As String) As Object
+        Return GetType(Form1).GetField(Field_name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(Main_form)
+    End Function
+
+End Module
