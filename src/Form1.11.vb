@@ -110,9 +110,9 @@ Partial Public Class Form1
     End Sub
 
     ' A clock value fills all four parameters, most significant byte first.
-    Public Sub Send_clock_frame(ByVal Command_code As Byte, ByVal Clock_value As Long)
-        Call Send_command_frame(Command_code, (Clock_value >> 24) And 255, (Clock_value >> 16) And 255, (Clock_value >> 8) And 255, Clock_value And 255)
-    End Sub
+    Public Function Send_clock_wait_for_ok(ByVal Command_code As Byte, ByVal Clock_value As Long) As Boolean
+        Return Send_command_wait_for_ok(Command_code, (Clock_value >> 24) And 255, (Clock_value >> 16) And 255, (Clock_value >> 8) And 255, Clock_value And 255)
+    End Function
 
     Public Function Clock_value_of_date(ByVal Date_value As Date) As Long
         Return CLng(Math.Floor((Date_value - Logger_clock_origin_date).TotalSeconds))

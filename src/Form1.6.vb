@@ -685,7 +685,7 @@ Partial Public Class Form1
 
         If rec_byte_counter <> 0 Then
 
-            Counter_crc_errors_bx.Text = Counter_Checksumm_ok = Counter_Checksumm_ok + 1
+            Counter_crc_errors_bx.Text = Counter_Checksumm_not_ok
 
         End If
 

@@ -56,3 +56,43 @@ Public Module Form_helpers
     End Function
 
 End Module
+
+' A second line whose logger end the test itself answers, for frames the stand-in never sends.
+Public Class Fake_logger_line
+    Implements IDisposable
+
+    Public Const Program_port As String = "/dev/ttyUSB7"
+    Const Logger_end As String = "/tmp/fake-logger-ttyUSB7"
+    ReadOnly Socat As Process
+
+    Public Sub New()
+        Socat = Process.Start("socat", "pty,raw,echo=0,link=" + Logger_end + " pty,raw,echo=0,link=" + Program_port)
+        Do Until File.Exists(Logger_end) And File.Exists(Program_port)
+            Threading.Thread.Sleep(50)
+        Loop
+    End Sub
+
+    ' Answers each of the next Times 8-byte command frames with Reply.
+    Public Function Answer_commands(ByVal Reply As Byte(), ByVal Times As Integer) As Threading.Tasks.Task
+        Return Threading.Tasks.Task.Run(
+            Sub()
+                Using Line As New FileStream(Logger_end, FileMode.Open, FileAccess.ReadWrite, FileShare.ReadWrite, 1)
+                    Dim Command(7) As Byte
+                    For Answer As Integer = 1 To Times
+                        Dim Count As Integer = 0
+                        Do While Count < 8
+                            Count += Line.Read(Command, Count, 8 - Count)
+                        Loop
+                        Line.Write(Reply, 0, Reply.Length)
+                        Line.Flush()
+                    Next
+                End Using
+            End Sub)
+    End Function
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Socat.Kill()
+        Socat.WaitForExit()
+    End Sub
+
+End Class

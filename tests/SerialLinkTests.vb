@@ -58,7 +58,7 @@ Public Class SerialLinkTests
             Assert.True(Main_form.Send_command_wait_for_ok(36, 200, 201, 202, 203))
             Assert.Contains("frame 1 36 200 201 202 203 75 3", Line.Output())
 
-            Main_form.Send_clock_frame(36, Main_form.Clock_value_of_date(Now))
+            Main_form.Send_clock_wait_for_ok(36, Main_form.Clock_value_of_date(Now))
             Click(Main_form.Close_bt)
         End Using
     End Sub
