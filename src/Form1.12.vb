@@ -57,7 +57,11 @@ Partial Public Class Form1
         Start_log_bt.Enabled = True
         Wr_time_bt.Enabled = True
 
-        Call status_tx_bx_standby()
+        If Logging_is_aktiv_flag Then
+            tx_bx_current_prog_status.Text = "LOGGING since " + Tx_bx_Log_data_start.Text
+        Else
+            Call status_tx_bx_standby()
+        End If
         Write_log_box_and_file("Read logger " + Tx_bx_ID.Text + " OK, attempt " & Read_attempt & vbNewLine)
         Return True
 
@@ -96,6 +100,7 @@ Partial Public Class Form1
         Next
         Tx_bx_alias.Text = Tx_bx_alias.Text.TrimEnd()
 
+        If Logging_is_aktiv_flag Then Tx_bx_Log_data_start.Text = Date_of_clock_value(Logger_log_start_clock_gl).ToString("dd\/MM\/yyyy    HH:mm:ss")
         Tx_bx_current_Intervall.Text = Measurement_Intervall
         Tx_bx_current_granularity.Text = Logger_granularity_s_gl
         Readings_bx.Text = Readings_counter_all
@@ -159,6 +164,7 @@ Partial Public Class Form1
     '-------------------------------------------------------------
     Private Sub Timer6_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timer6.Tick
         Tx_bx_pc_time.Text = Now.ToString("dd\/MM\/yyyy HH:mm:ss")
+        If TabControl_Logger_time_start.TabPages.Contains(TabPage_time_start) AndAlso TabControl_Logger_time_start.SelectedTab Is TabPage_time_start Then Call Show_start_window()
     End Sub
 
 End Class

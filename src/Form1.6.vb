@@ -295,6 +295,10 @@ Partial Public Class Form1
                                "Program Log:" + vbNewLine + vbNewLine)
 
 
+        ' The allowed window for a programmed log start
+        log_start_min_minutes_in_the_future_int_gl = 5
+        log_start_max_Days_in_the_future_int_gl = 30
+
         'DateTime-Picker start populate
 
         DateTimePicker_start_time.Format = DateTimePickerFormat.Custom

@@ -10,7 +10,6 @@ Public Class ReadTests
             Assert.StartsWith(Now.ToString("dd\/MM\/yyyy"), Main_form.L_Time_bx.Text)
             Assert.NotEqual("", Main_form.Tx_bx_alias.Text)
             Assert.True(Main_form.bt_download.Enabled And Main_form.Bt_config_logger.Enabled And Main_form.Start_log_bt.Enabled And Main_form.Wr_time_bt.Enabled)
-            Assert.Equal("STANDBY", Main_form.tx_bx_current_prog_status.Text)
             Click(Main_form.Close_bt)
         End Using
     End Sub
