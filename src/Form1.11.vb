@@ -105,6 +105,7 @@ Partial Public Class Form1
         crc_msb_sendbyte_8 = Summe_sendbytes \ 256
 
         Empfang_string = ""
+        SerialPort1.DiscardInBuffer()
         Call Sendstring_data()
 
     End Sub

@@ -768,6 +768,7 @@ Partial Public Class Form1
 
             For counter = 1 To RAS232_reading_lengh
 
+                Buffer_writer_all_data.Write(RS232_reading_array_glob_b(counter) & " ")
                 counter_counts_70_byte_value = counter_counts_70_byte_value + 1
                 ' Starts a new line every 70 positions, one frame per line.
                 If counter_counts_70_byte_value = Byfer_marker_long Then

@@ -96,3 +96,25 @@ Public Class Fake_logger_line
     End Sub
 
 End Class
+
+Public Module Dialog_helpers
+
+    ' Clicks the button with this text on the next message box that opens.
+    Public Sub Answer_next_message_box(ByVal Answer_text As String)
+        Dim Answer_timer As New Timer With {.Interval = 300}
+        AddHandler Answer_timer.Tick,
+            Sub()
+                For Each Open_form As Form In Application.OpenForms
+                    For Each Answer_button In Open_form.Controls.OfType(Of Button)()
+                        If Answer_button.Text.Replace("&", "") = Answer_text Then
+                            Answer_timer.Stop()
+                            Answer_button.PerformClick()
+                            Return
+                        End If
+                    Next
+                Next
+            End Sub
+        Answer_timer.Start()
+    End Sub
+
+End Module

@@ -1,0 +1,82 @@
+Imports System.IO
+
+<Collection("Logger line")>
+Public Class DownloadTests
+
+    <Fact>
+    Public Sub Download_writes_the_readings_into_the_txt_file_and_the_workbook()
+        Using Main_form = Shown_form()
+            Click(Main_form.but_read_status)
+            Click(Main_form.Bt_config_logger)
+            Main_form.up_down_intervall.Value = 2
+            Click(Main_form.Applay_config)
+            Main_form.RadioButton_start_now.Checked = True
+            Click(Main_form.Start_log_bt)
+            Main_form.WaitOnGUI_mS(7000)
+            Click(Main_form.but_read_status)
+            Main_form.ch_bx_create_excel_file.Checked = True
+            Main_form.ch_bx_create_excel_chart.Checked = True
+
+            Click(Main_form.bt_download)
+
+            Dim Data_lines As String() = File.ReadAllLines(Form_field(Main_form, "File_path_and_name"))
+            Assert.InRange(Data_lines.Length - 1, 3, 5)
+            For Each Data_line In Data_lines.Skip(1)
+                Dim Values As String() = Data_line.Split(";"c)
+                Dim t As Long = (Date.ParseExact(Values(0) + " " + Values(1), "dd\/MM\/yyyy HH:mm:ss", Nothing) - #1/1/2000#).TotalSeconds
+                Assert.Equal(t Mod 50, CLng(Values(2)))
+                Assert.Equal(((5470 + (t \ 60) Mod 1000) * 0.01 - 39.7).ToString("0.00"), Values(3))
+                Assert.Equal(((400 + t Mod 300) * 0.1).ToString("0.0"), Values(4))
+            Next
+            Dim Workbook_lines As String() = File.ReadAllLines(Path.ChangeExtension(Form_field(Main_form, "File_path_and_name"), ".xls"))
+            Assert.Equal(Data_lines(1).Split(";"c)(2), Workbook_lines(1).Split(vbTab)(2))
+            Assert.Equal("Chart: B1:I" & Data_lines.Length, Workbook_lines.Last())
+            Assert.Equal((Data_lines.Length - 1) & " Readings", Main_form.N_download_label.Text)
+
+            Click(Main_form.Button3)
+            Click(Main_form.Applay_config)
+            Click(Main_form.Close_bt)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub A_record_frame_with_a_wrong_sum_is_counted_and_not_stored()
+        Using Fake_line As New Fake_logger_line(), Main_form As New Form1()
+            Main_form.Show()
+            Main_form.ComboBox_Ports_aviable.SelectedItem = Fake_logger_line.Program_port
+            Dim Status_frame(69) As Byte
+            Status_frame(0) = 123 : Status_frame(1) = 1 : Status_frame(35) = 2 : Status_frame(65) = 126 : Status_frame(69) = 125
+            Fake_line.Answer_commands(Status_frame, 1)
+            Click(Main_form.but_read_status)
+
+            Dim Records(144) As Byte
+            Records(0) = 123 : Records(1) = 1 : Records(3) = 1 : Records(65) = 125 : Records(69) = 125
+            Records(70) = 123 : Records(71) = 1 : Records(73) = 2 : Records(135) = 99 : Records(139) = 125
+            System.Text.Encoding.ASCII.GetBytes("END" + vbCrLf).CopyTo(Records, 140)
+            Fake_line.Answer_commands(Records, 1)
+            Click(Main_form.bt_download)
+
+            Assert.Single(Form_field(Main_form, "Logger_data_struct"))
+            Assert.Equal("1", Main_form.Counter_crc_errors_bx.Text)
+            Assert.Contains("Bad record frame 2", Main_form.RichTextBox_data_files_log.Text)
+            Click(Main_form.Close_bt)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Erase_empties_the_logger_seen_in_the_next_read()
+        Using Main_form = Shown_form()
+            Main_form.RadioButton_start_now.Checked = True
+            Click(Main_form.but_read_status)
+            Click(Main_form.Start_log_bt)
+
+            Answer_next_message_box("Yes")
+            Click(Main_form.bt_erase)
+
+            Assert.Equal("0", Main_form.Readings_bx.Text)
+            Assert.Equal("STANDBY", Main_form.tx_bx_current_prog_status.Text)
+            Click(Main_form.Close_bt)
+        End Using
+    End Sub
+
+End Class
