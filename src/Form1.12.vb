@@ -73,7 +73,7 @@ Partial Public Class Form1
         Dim Logger_time_date As Date = Date_of_clock_value(Logger_timestamp_long)
 
         Tx_bx_ID.Text = System.Text.Encoding.ASCII.GetString(Serialnumber_bytes_gl)
-        L_Time_bx.Text = Logger_time_date.ToString("dd\/MM\/yyyy    HH:mm:ss")
+        L_Time_bx.Text = Logger_time_date.ToString("dd\/MM\/yyyy HH:mm:ss")
 
         Diff_PC_sek_Logger_time_int = CInt((Now - Logger_time_date).TotalSeconds)
         Tx_bx_Differenz_Time.Text = Diff_PC_sek_Logger_time_int & " s"

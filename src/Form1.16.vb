@@ -14,6 +14,7 @@ Partial Public Class Form1
         label_delta_time.Text = ""
         Tx_bx_current_Intervall.Text = ""
         Tx_bx_current_granularity.Text = ""
+        Battery_Label.Text = ""
         Read_Attempt_Label.Text = ""
         Atempt_vor_text.Text = ""
         Call Erase_struckture_and_Display()

@@ -8,7 +8,7 @@ Public Class Logger_line_fixture
     Public ReadOnly Output_file As String = Path.GetTempFileName()
 
     Public Sub New()
-        Dim Folder As String = AppDomain.CurrentDomain.BaseDirectory
+        Dim Folder As String = Path.GetDirectoryName(GetType(Logger_line_fixture).Assembly.Location)
         Do Until Directory.Exists(Path.Combine(Folder, "stubs"))
             Folder = Path.GetDirectoryName(Folder.TrimEnd("/"c))
         Loop
@@ -27,6 +27,7 @@ Public Class Logger_line_fixture
 
     Public Sub Dispose() Implements IDisposable.Dispose
         Process.Start("pkill", "-f logger-standin-ttyUSB0").WaitForExit()
+        alrinix.My.MySettings.Default.PortIndex = -1
     End Sub
 
 End Class
@@ -91,8 +92,10 @@ Public Class Fake_logger_line
     End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        Socat.Kill()
+        Process.Start("kill", Socat.Id.ToString()).WaitForExit()
         Socat.WaitForExit()
+        ' The port list of the next window no longer holds this port: forget the choice of it.
+        alrinix.My.MySettings.Default.PortIndex = -1
     End Sub
 
 End Class
