@@ -143,8 +143,7 @@ Partial Public Class Form1
     '-------------------------------------------------------------
     Private Sub bt_set_fake_time_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bt_set_fake_time.Click
         If Not Fake_time_set.Checked Then
-            tx_bx_current_prog_status.Text = "Tick ""Set Fake Time"" first"
-            Write_log_box_and_file("Fake time not sent: tick ""Set Fake Time"" first" + vbNewLine)
+            Status_and_log("Fake time not sent: tick ""Set Fake Time"" first")
             Return
         End If
         Call Set_logger_clock(Now.AddSeconds(-(Max_clock_Deviation_up_dw.Value + 60)))

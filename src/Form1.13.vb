@@ -60,11 +60,11 @@ Partial Public Class Form1
         Logger_new_prepare_granularity_as_int = up_down_granularity.Value
 
         If Logger_new_prepare_granularity_as_int > Logger_new_prepare_intervall_as_int Then
-            Call Refuse_config("GRANULARITY must not be larger than INTERVALL")
+            Status_and_log("Config not sent: GRANULARITY must not be larger than INTERVALL")
             Return
         End If
         If CH_bx_change_alias.Checked And tx_bx_new_alias_name.Text = "" Then
-            Call Refuse_config("ALIAS is ticked, but the alias is empty")
+            Status_and_log("Config not sent: ALIAS is ticked, but the alias is empty")
             Return
         End If
 
@@ -100,11 +100,6 @@ Partial Public Class Form1
         If Not Written_ok Then Write_log_box_and_file("Config not written: no OK from the logger" + vbNewLine)
         Call Read_logger_status()
 
-    End Sub
-
-    Public Sub Refuse_config(ByVal Reason_str As String)
-        tx_bx_current_prog_status.Text = Reason_str
-        Write_log_box_and_file("Config not sent: " + Reason_str + vbNewLine)
     End Sub
 
     ' Code 64: p1 says what is modified, the value follows in p2-p4

@@ -21,8 +21,7 @@ Partial Public Class Form1
             Call Show_start_window()
 
         Else
-            tx_bx_current_prog_status.Text = "Choose START RIGHT NOW or TIME PROGRAMMED"
-            Write_log_box_and_file("Logger not started: choose START RIGHT NOW or TIME PROGRAMMED" + vbNewLine)
+            Status_and_log("Logger not started: choose START RIGHT NOW or TIME PROGRAMMED")
         End If
 
     End Sub
@@ -52,14 +51,14 @@ Partial Public Class Form1
         Dim Last_end_date As Date = Start_date.AddSeconds(Logger_memory_readings_gl * Measurement_Intervall)
 
         If Start_date < Now.AddMinutes(log_start_min_minutes_in_the_future_int_gl) Or Start_date > Now.AddDays(log_start_max_Days_in_the_future_int_gl) Then
-            Call Refuse_start("the start time is outside " + Label_earliest_log_start.Text + " to " + Latest_log_start_label.Text)
+            Status_and_log("Start refused: the start time is outside " + Label_earliest_log_start.Text + " to " + Latest_log_start_label.Text)
             Return
         End If
 
         If RadioButton_log_end_time.Checked Or RadioButton4_log_duration.Checked Then
             Label_last_log_end.Text = Last_end_date.ToString("dd\/MM\/yyyy HH:mm")
             If DateTimePicker_end_time.Value > Last_end_date Then
-                Call Refuse_start("the end is past the maximum duration (" + Label_last_log_end.Text + ")")
+                Status_and_log("Start refused: the end is past the maximum duration (" + Label_last_log_end.Text + ")")
                 Return
             End If
         End If
@@ -73,11 +72,6 @@ Partial Public Class Form1
             Write_log_box_and_file("Start time not set: no OK from the logger" + vbNewLine)
         End If
 
-    End Sub
-
-    Public Sub Refuse_start(ByVal Reason_str As String)
-        tx_bx_current_prog_status.Text = "Start refused: " + Reason_str
-        Write_log_box_and_file("Start refused: " + Reason_str + vbNewLine)
     End Sub
 
 End Class

@@ -181,8 +181,7 @@ Partial Public Class Form1
     Private Sub bt_Demo_file_to_xls_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bt_Demo_file_to_xls.Click
 
         If Not ch_bx_use_example_txt_file.Checked Then
-            tx_bx_current_prog_status.Text = "Tick ""Use demo file"" first"
-            Write_log_box_and_file("No demo file: tick ""Use demo file"" first" + vbNewLine)
+            Status_and_log("No demo file: tick ""Use demo file"" first")
             Return
         End If
 

@@ -82,6 +82,12 @@ Partial Public Class Form1
         Button_apply_start_time.Enabled = False
     End Sub
 
+    ' Says in the status box and in the log what happened, for example why a job sent nothing
+    Public Sub Status_and_log(ByVal Message_str As String)
+        tx_bx_current_prog_status.Text = Message_str
+        Write_log_box_and_file(Message_str + vbNewLine)
+    End Sub
+
     Public Sub status_tx_bx_standby()
         tx_bx_current_prog_status.Text = "STANDBY"
         tx_bx_current_prog_status.BackColor = Color.LightGreen
