@@ -85,14 +85,14 @@ Partial Public Class Form1
             label_delta_time.Text = ""
         End If
 
-        Cfg_config_byte = Rec_data(28) * 256 + Rec_data(29)
-        Measurement_Intervall = Rec_data(30) * 256 + Rec_data(31)
-        Logger_granularity_s_gl = Rec_data(32) * 256 + Rec_data(33)
+        Cfg_config_byte = Rec_data_value(28, 2)
+        Measurement_Intervall = Rec_data_value(30, 2)
+        Logger_granularity_s_gl = Rec_data_value(32, 2)
         Battery_Label.Text = Rec_data(34)
-        Readings_counter_all = Rec_data(35) * 256 + Rec_data(36)
-        Logger_log_start_clock_gl = Rec_data(37) * 16777216.0 + Rec_data(38) * 65536 + Rec_data(39) * 256 + Rec_data(40)
+        Readings_counter_all = Rec_data_value(35, 2)
+        Logger_log_start_clock_gl = Rec_data_value(37, 4)
         Logging_is_aktiv_flag = Logger_log_start_clock_gl <> 0
-        Logger_memory_readings_gl = Rec_data(57) * 256 + Rec_data(58)
+        Logger_memory_readings_gl = Rec_data_value(57, 2)
 
         Tx_bx_alias.Text = ""
         For RS232_index_int_gl = 41 To 56
@@ -117,6 +117,16 @@ Partial Public Class Form1
         Show_bit_picture(Pic_box_2CH_on_b, 7)
 
     End Sub
+
+    ' The value of Byte_count frame bytes from Rec_data(First_position) on, high byte first
+    Public Function Rec_data_value(ByVal First_position As Integer, ByVal Byte_count As Integer) As Long
+        Dim Value_long As Long
+        ' Rec_data holds Singles: CLng keeps the sum in whole numbers beyond 2^24.
+        For Position As Integer = First_position To First_position + Byte_count - 1
+            Value_long = Value_long * 256 + CLng(Rec_data(Position))
+        Next
+        Return Value_long
+    End Function
 
     ' Green tick when bit Bit_no (from 0) of the config word is set, red cross when not
     Public Sub Show_bit_picture(ByVal Picture_box As PictureBox, ByVal Bit_no As Integer)

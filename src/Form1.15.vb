@@ -60,14 +60,14 @@ Partial Public Class Form1
     Public Function Reading_of_record_frame() As Logger_download_data_container
         Dim Reading As Logger_download_data_container
 
-        Reading.Time_of_reading = Date_of_clock_value(Rec_data(5) * 16777216.0 + Rec_data(6) * 65536 + Rec_data(7) * 256 + Rec_data(8))
-        Reading.Activity_counts = Rec_data(9) * 256 + Rec_data(10)
-        Reading.Temperature_deg_c = (Rec_data(11) * 256 + Rec_data(12)) * 0.01 + TemperatureOffsetCoefficient
-        Reading.Humidity_percent = (Rec_data(13) * 256 + Rec_data(14)) * 0.1
-        Reading.Light_lux = Rec_data(15) * 256 + Rec_data(16)
-        Reading.External_volt_mv = Rec_data(17) * 256 + Rec_data(18)
-        Reading.Weight_ch1_g = (Rec_data(19) * 256 + Rec_data(20)) * 0.1
-        Reading.Weight_ch2_g = (Rec_data(21) * 256 + Rec_data(22)) * 0.1
+        Reading.Time_of_reading = Date_of_clock_value(Rec_data_value(5, 4))
+        Reading.Activity_counts = Rec_data_value(9, 2)
+        Reading.Temperature_deg_c = Rec_data_value(11, 2) * 0.01 + TemperatureOffsetCoefficient
+        Reading.Humidity_percent = Rec_data_value(13, 2) * 0.1
+        Reading.Light_lux = Rec_data_value(15, 2)
+        Reading.External_volt_mv = Rec_data_value(17, 2)
+        Reading.Weight_ch1_g = Rec_data_value(19, 2) * 0.1
+        Reading.Weight_ch2_g = Rec_data_value(21, 2) * 0.1
         Return Reading
     End Function
 
