@@ -38,6 +38,11 @@ Partial Public Class Form1
 
     End Sub
 
+    ' ESC on the main window does what Clear Form (ESC) does
+    Private Sub Form1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+        If e.KeyCode = Keys.Escape Then Bt_clear_formular.PerformClick()
+    End Sub
+
     ' Clear, under the program log: the box only, the log file stays
     Private Sub Clear_log_rt_bx_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Clear_log_rt_bx.Click
         RichTextBox_data_files_log.Clear()

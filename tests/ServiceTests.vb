@@ -36,6 +36,31 @@ Public Class ServiceTests
     End Sub
 
     <Fact>
+    Public Sub Escape_clears_the_form_as_the_click_does()
+        Using Main_form As New Form1()
+            Main_form.Show()
+            Main_form.Tx_bx_ID.Text = "LG12345"
+
+            GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Main_form, {New KeyEventArgs(Keys.Escape)})
+
+            Assert.Equal("", Main_form.Tx_bx_ID.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Rest_Reg_Wr_writes_the_txt_file_and_the_port_options_into_the_registry()
+        My.Computer.Registry.CurrentUser.DeleteSubKeyTree("Software\alrinix", False)
+        Using Main_form As New Form1()
+            Main_form.Show()
+
+            Click(Main_form.Regestry_wr_teas_bt)
+
+            Assert.Equal(Form_field(Main_form, "File_path_and_name") + "", My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\alrinix", "Actual txt file", Nothing))
+            Assert.Equal(alrinix.My.MySettings.Default.ComPortNo + ";" + Main_form.ComboBox_Baudrate.SelectedItem, My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\alrinix", "Options", Nothing))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub The_service_tabs_are_shown_and_hidden_again()
         Using Main_form As New Form1()
             Main_form.Show()
