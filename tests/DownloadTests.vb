@@ -33,6 +33,10 @@ Public Class DownloadTests
             Assert.Equal("Chart: B1:I" & Data_lines.Length, Workbook_lines.Last())
             Assert.Equal((Data_lines.Length - 1) & " Readings", Main_form.N_download_label.Text)
 
+            Click(Main_form.Button2)
+            Assert.Equal("", Main_form.N_download_label.Text)
+            Assert.Equal("", Main_form.Tx_bx_Log_data_start.Text + Main_form.Tx_bx_Log_data_end.Text + Main_form.Tx_bx_Log_data_duration.Text)
+
             Click(Main_form.Button3)
             Click(Main_form.Applay_config)
             Click(Main_form.Close_bt)
@@ -60,6 +64,53 @@ Public Class DownloadTests
             Assert.Equal("1", Main_form.Counter_crc_errors_bx.Text)
             Assert.Contains("Bad record frame 2", Main_form.RichTextBox_data_files_log.Text)
             Click(Main_form.Close_bt)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub A_download_without_record_frames_ends_at_Max_Download_Time()
+        Using Fake_line As New Fake_logger_line(), Main_form As New Form1()
+            Main_form.Show()
+            Main_form.ComboBox_Ports_aviable.SelectedItem = Fake_logger_line.Program_port
+            Main_form.up_dwn_Max_downloadtime.Value = 1
+            Dim Status_frame(69) As Byte
+            Status_frame(0) = 123 : Status_frame(1) = 1 : Status_frame(35) = 2 : Status_frame(65) = 126 : Status_frame(69) = 125
+            Fake_line.Answer_commands(Status_frame, 1)
+            Click(Main_form.but_read_status)
+
+            Click(Main_form.bt_download)
+
+            Assert.Contains("Download ended: Max Download-Time reached", Main_form.RichTextBox_data_files_log.Text)
+            Assert.Equal(1.0, CDbl(Main_form.TextBox_downloadtime.Text))
+            Click(Main_form.Close_bt)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub The_demo_file_goes_into_a_workbook_only_when_ticked()
+        Dim Data_file As String = Path.Combine(Path.GetTempPath(), "alrinix demo.txt")
+        Dim Workbook_file As String = Path.ChangeExtension(Data_file, ".xls")
+        File.WriteAllLines(Data_file, {"Date;Time;Activity;Temperature 'C;Humidity %;Light Lux;External mV;Weight CH1 g;Weight CH2 g",
+                                       "15/12/2026;10:00:00;12;21.50;45.0;300;1200;10.5;0.0",
+                                       "15/12/2026;10:01:00;14;21.75;45.5;310;1210;10.6;0.2"})
+        File.Delete(Workbook_file)
+        Using Main_form As New Form1()
+            Main_form.Show()
+            Answer_next_file_dialog(Data_file)
+            Click(Main_form.bt_Demo_file_to_xls)
+            Assert.False(File.Exists(Workbook_file))
+
+            Main_form.ch_bx_use_example_txt_file.Checked = True
+            Click(Main_form.bt_Demo_file_to_xls)
+
+            Dim Data_lines As String() = File.ReadAllLines(Data_file)
+            Dim Workbook_lines As String() = File.ReadAllLines(Workbook_file)
+            For Line_no As Integer = 1 To 2
+                Dim Values As String() = Data_lines(Line_no).Split(";"c)
+                Dim Cells As String() = Workbook_lines(Line_no).Split(vbTab)
+                Assert.Equal(Values.Take(2), Cells.Take(2))
+                Assert.Equal(Values.Skip(2).Select(Function(Value) CDbl(Value)), Cells.Skip(2).Select(Function(Cell) CDbl(Cell)))
+            Next
         End Using
     End Sub
 

@@ -6,13 +6,14 @@ Public Class Logger_line_fixture
 
     Public Const Program_port As String = "/dev/ttyUSB0"
     Public ReadOnly Output_file As String = Path.GetTempFileName()
+    ReadOnly Start_script As Process
 
     Public Sub New()
         Dim Folder As String = Path.GetDirectoryName(GetType(Logger_line_fixture).Assembly.Location)
         Do Until Directory.Exists(Path.Combine(Folder, "stubs"))
             Folder = Path.GetDirectoryName(Folder.TrimEnd("/"c))
         Loop
-        Process.Start("bash", "-c ""exec '" + Folder + "/stubs/logger/start-logger.sh' LG12345 " + Program_port + " > '" + Output_file + "' 2>&1""")
+        Start_script = Process.Start("bash", "-c ""exec '" + Folder + "/stubs/logger/start-logger.sh' LG12345 " + Program_port + " > '" + Output_file + "' 2>&1""")
         For Wait_loops As Integer = 1 To 300
             If Output().Contains("baud 9600") Then Exit For
             Threading.Thread.Sleep(100)
@@ -26,7 +27,9 @@ Public Class Logger_line_fixture
     End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        Process.Start("pkill", "-f logger-standin-ttyUSB0").WaitForExit()
+        ' Only what this fixture started: the script's socat and stand-in, then the script itself.
+        Process.Start("pkill", "-P " & Start_script.Id).WaitForExit()
+        Start_script.WaitForExit()
         alrinix.My.MySettings.Default.PortIndex = -1
     End Sub
 
@@ -104,6 +107,15 @@ Public Module Dialog_helpers
 
     ' Clicks the button with this text on the next message box that opens.
     Public Sub Answer_next_message_box(ByVal Answer_text As String)
+        Answer_next_dialog(Answer_text, Nothing)
+    End Sub
+
+    ' Puts File_path into the file name box of the next file dialog that opens and clicks Open.
+    Public Sub Answer_next_file_dialog(ByVal File_path As String)
+        Answer_next_dialog("Open", File_path)
+    End Sub
+
+    Private Sub Answer_next_dialog(ByVal Answer_text As String, ByVal File_path As String)
         Dim Answer_timer As New Timer With {.Interval = 300}
         AddHandler Answer_timer.Tick,
             Sub()
@@ -111,6 +123,7 @@ Public Module Dialog_helpers
                     For Each Answer_button In Open_form.Controls.OfType(Of Button)()
                         If Answer_button.Text.Replace("&", "") = Answer_text Then
                             Answer_timer.Stop()
+                            If File_path IsNot Nothing Then Open_form.Controls.OfType(Of ComboBox)().First(Function(Box) Box.DropDownStyle = ComboBoxStyle.DropDown).Text = File_path
                             Answer_button.PerformClick()
                             Return
                         End If

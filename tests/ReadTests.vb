@@ -15,6 +15,16 @@ Public Class ReadTests
     End Sub
 
     <Fact>
+    Public Sub PC_TIME_shows_the_current_time()
+        Using Main_form As New Form1()
+            Main_form.Show()
+            Main_form.WaitOnGUI_mS(1500)
+            Dim Shown_time As Date = Date.ParseExact(Main_form.Tx_bx_pc_time.Text, "dd\/MM\/yyyy HH:mm:ss", Nothing)
+            Assert.InRange((Now - Shown_time).TotalSeconds, 0, 2)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub A_status_frame_with_a_wrong_sum_fails_the_read()
         Using Fake_line As New Fake_logger_line(), Main_form As New Form1()
             Main_form.Show()
