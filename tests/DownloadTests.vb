@@ -45,13 +45,8 @@ Public Class DownloadTests
 
     <Fact>
     Public Sub A_record_frame_with_a_wrong_sum_is_counted_and_not_stored()
-        Using Fake_line As New Fake_logger_line(), Main_form As New Form1()
-            Main_form.Show()
-            Main_form.ComboBox_Ports_aviable.SelectedItem = Fake_logger_line.Program_port
-            Dim Status_frame(69) As Byte
-            Status_frame(0) = 123 : Status_frame(1) = 1 : Status_frame(35) = 2 : Status_frame(65) = 126 : Status_frame(69) = 125
-            Fake_line.Answer_commands(Status_frame, 1)
-            Click(Main_form.but_read_status)
+        Using Fake_line As New Fake_logger_line(), Main_form = Shown_form(Fake_logger_line.Program_port)
+            Read_a_status_of_two_readings(Fake_line, Main_form)
 
             Dim Records(144) As Byte
             Records(0) = 123 : Records(1) = 1 : Records(3) = 1 : Records(65) = 125 : Records(69) = 125
@@ -69,14 +64,9 @@ Public Class DownloadTests
 
     <Fact>
     Public Sub A_download_without_record_frames_ends_at_Max_Download_Time()
-        Using Fake_line As New Fake_logger_line(), Main_form As New Form1()
-            Main_form.Show()
-            Main_form.ComboBox_Ports_aviable.SelectedItem = Fake_logger_line.Program_port
+        Using Fake_line As New Fake_logger_line(), Main_form = Shown_form(Fake_logger_line.Program_port)
             Main_form.up_dwn_Max_downloadtime.Value = 1
-            Dim Status_frame(69) As Byte
-            Status_frame(0) = 123 : Status_frame(1) = 1 : Status_frame(35) = 2 : Status_frame(65) = 126 : Status_frame(69) = 125
-            Fake_line.Answer_commands(Status_frame, 1)
-            Click(Main_form.but_read_status)
+            Read_a_status_of_two_readings(Fake_line, Main_form)
 
             Click(Main_form.bt_download)
 
@@ -128,6 +118,14 @@ Public Class DownloadTests
             Assert.Equal("STANDBY", Main_form.tx_bx_current_prog_status.Text)
             Click(Main_form.Close_bt)
         End Using
+    End Sub
+
+    ' A read whose status frame, from the test's own line, counts 2 readings.
+    Private Sub Read_a_status_of_two_readings(ByVal Fake_line As Fake_logger_line, ByVal Main_form As Form1)
+        Dim Status_frame(69) As Byte
+        Status_frame(0) = 123 : Status_frame(1) = 1 : Status_frame(35) = 2 : Status_frame(65) = 126 : Status_frame(69) = 125
+        Fake_line.Answer_commands(Status_frame, 1)
+        Click(Main_form.but_read_status)
     End Sub
 
 End Class

@@ -42,11 +42,11 @@ End Class
 
 Public Module Form_helpers
 
-    ' The program's main window, shown, with the stand-in's port chosen on the OPTIONS tab.
-    Public Function Shown_form() As Form1
+    ' The program's main window, shown, with the stand-in's port (or Port) chosen on the OPTIONS tab.
+    Public Function Shown_form(Optional ByVal Port As String = Logger_line_fixture.Program_port) As Form1
         Dim Main_form As New Form1()
         Main_form.Show()
-        Main_form.ComboBox_Ports_aviable.SelectedItem = Logger_line_fixture.Program_port
+        Main_form.ComboBox_Ports_aviable.SelectedItem = Port
         Return Main_form
     End Function
 

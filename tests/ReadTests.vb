@@ -26,9 +26,7 @@ Public Class ReadTests
 
     <Fact>
     Public Sub A_status_frame_with_a_wrong_sum_fails_the_read()
-        Using Fake_line As New Fake_logger_line(), Main_form As New Form1()
-            Main_form.Show()
-            Main_form.ComboBox_Ports_aviable.SelectedItem = Fake_logger_line.Program_port
+        Using Fake_line As New Fake_logger_line(), Main_form = Shown_form(Fake_logger_line.Program_port)
             Dim Bad_frame(69) As Byte
             Bad_frame(0) = 123
             Bad_frame(1) = 1
