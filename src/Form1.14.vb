@@ -26,12 +26,13 @@ Partial Public Class Form1
 
     End Sub
 
-    Public Sub Start_at_x_Time_Elements_enabled()
-        DateTimePicker_start_time.Enabled = True
-        DateTimePicker_end_time.Enabled = True
-        RadioButton_log_end_time.Enabled = True
-        RadioButton4_log_duration.Enabled = True
-        Button_apply_start_time.Enabled = True
+    ' The Progr. tab's start elements, enabled, or disabled with False
+    Public Sub Start_at_x_Time_Elements_enabled(Optional ByVal Enabled As Boolean = True)
+        DateTimePicker_start_time.Enabled = Enabled
+        DateTimePicker_end_time.Enabled = Enabled
+        RadioButton_log_end_time.Enabled = Enabled
+        RadioButton4_log_duration.Enabled = Enabled
+        Button_apply_start_time.Enabled = Enabled
     End Sub
 
     ' Now, the earliest and the latest allowed start, and the maximum duration

@@ -75,11 +75,7 @@ Partial Public Class Form1
     End Sub
 
     Public Sub Start_at_x_Time_Elements_disabled()
-        DateTimePicker_start_time.Enabled = False
-        DateTimePicker_end_time.Enabled = False
-        RadioButton_log_end_time.Enabled = False
-        RadioButton4_log_duration.Enabled = False
-        Button_apply_start_time.Enabled = False
+        Call Start_at_x_Time_Elements_enabled(False)
     End Sub
 
     ' Says in the status box and in the log what happened, for example why a job sent nothing
