@@ -11,10 +11,10 @@ Partial Public Class Form1
 
     Private Property RS232_reading_array_b(ByVal Zaehler1_loc_long As Long) As Integer
         Get
-            Return _rS232_reading_array_b
+            Return _rS232_reading_array_b(Zaehler1_loc_long)
         End Get
         Set(ByVal value As Integer)
-            _rS232_reading_array_b = value
+            _rS232_reading_array_b(Zaehler1_loc_long) = value
         End Set
     End Property
 

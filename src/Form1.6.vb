@@ -67,14 +67,13 @@ Partial Public Class Form1
             ' from 0 on every pass, so a match must be complete within a single poll.
             If Message_check_byte_in_bit_gl = 7 Then
                 Function_Wait_for_few_diffrent_strings = True
-                Exit Do
 
             Else
                 Function_Wait_for_few_diffrent_strings = False
             End If
 
 
-            If Message_check_byte_in_bit_gl = -1 Then
+            If Message_check_byte_in_bit_gl = 7 Then
                 If show_msg_box_str = "YES" Then MsgBox(Success_message_str + " :)")
 
                 Exit Do
@@ -256,7 +255,7 @@ Partial Public Class Form1
 
         ' parameter form settings
 
-        ComboBox_Ports_aviable.SelectedIndex = My.Settings.PortIndex
+        If My.Settings.PortIndex < ComboBox_Ports_aviable.Items.Count Then ComboBox_Ports_aviable.SelectedIndex = My.Settings.PortIndex
 
         Label_comPort_no.Text = "Port: " + Port_no_from_aviable_list
         Label_Baudrate.Text = "Baud: " + My.Settings.Baudrate_text_str
@@ -648,7 +647,7 @@ Partial Public Class Form1
             rec_byte_counter = 2
             Counter_Checksumm_not_ok = Counter_Checksumm_not_ok + 1
         Else
-            Flag_Checksumm_not_ok = False
+            Flag_Checksumm_not_ok = rec_byte_counter <> 0
             Counter_Checksumm_ok = Counter_Checksumm_ok + 1
         End If
 
@@ -790,6 +789,7 @@ Partial Public Class Form1
 
             ' Write errors are only counted; the caller gets no exception.
             Counter_write_errors = Counter_write_errors + 1
+            If Not Buffer_writer_all_data Is Nothing Then Buffer_writer_all_data.Close()
 
         End Try
 

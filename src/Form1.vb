@@ -22,8 +22,8 @@ Partial Public Class Form1
     ''' </summary>
     Private Declare Function WritePrivateProfileString Lib "kernel32.dll" Alias "WritePrivateProfileStringA" (ByVal lpApplicationName As String, ByVal lpKeyName As String, ByVal lpString As String, ByVal lpFileName As String) As Integer
 
-    Public Declare Function GetAsyncKeyState Lib "user32" (ByVal vKey As Long) As Integer  'Kontrolliert ob Taste gedrück worden ist. Nur funktionsweise bei Betriebssystem NT4 und höher
-    Public Declare Function GetInputState Lib "user32" () As Long 'Kontrolliert ob Taste oder Maustaste im Moment gedrückt wird. => Achtung: fehler-behaftet bei bestimmten Programmen
+    Public Declare Function GetAsyncKeyState Lib "user32" (ByVal vKey As Integer) As Integer  'Kontrolliert ob Taste gedrück worden ist. Nur funktionsweise bei Betriebssystem NT4 und höher
+    Public Declare Function GetInputState Lib "user32" () As Integer 'Kontrolliert ob Taste oder Maustaste im Moment gedrückt wird. => Achtung: fehler-behaftet bei bestimmten Programmen
     'Der Wert der 0 ist, wird keine Taste gedrückt. Ein Wert ungleich 0 bedeutet, dass eine Taste gedrückt wird.
 
     Private components As System.ComponentModel.IContainer
@@ -176,7 +176,7 @@ Partial Public Class Form1
     Friend WithEvents Label169 As System.Windows.Forms.Label
     Friend WithEvents Button4 As System.Windows.Forms.Button
 
-    Private _rS232_reading_array_b As Integer
+    Private _rS232_reading_array_b(70) As Integer
 
     ''' <summary>
     ''' A new Thread is a foreground thread unless IsBackground is set, and a foreground thread

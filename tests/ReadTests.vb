@@ -41,6 +41,15 @@ Public Class ReadTests
             Assert.Equal("READ FAILED", Main_form.tx_bx_current_prog_status.Text)
             Assert.Contains("Read logger failed", Main_form.RichTextBox_data_files_log.Text)
             Assert.False(Main_form.bt_download.Enabled Or Main_form.Bt_config_logger.Enabled Or Main_form.Start_log_bt.Enabled Or Main_form.Wr_time_bt.Enabled)
+
+            ' Device number 0 with a matching sum: the sum alone does not make the frame good.
+            Bad_frame(1) = 0
+            Bad_frame(65) = 123
+            Fake_line.Answer_commands(Bad_frame, 3)
+            Click(Main_form.but_read_status)
+
+            Assert.Equal("Device No out of Range", Main_form.CRC_ERROR_TYP_bx.Text)
+            Assert.Equal("READ FAILED", Main_form.tx_bx_current_prog_status.Text)
             Click(Main_form.Close_bt)
         End Using
     End Sub
