@@ -38,7 +38,7 @@ Partial Public Class Form1
             Write_log_box_and_file("Read attempt " & Read_attempt & " failed: " + CRC_ERROR_TYP_bx.Text + vbNewLine)
         Next
 
-        If Read_attempt > 3 Or Flag_Checksumm_not_ok Or Not SerialPort1.IsOpen Then
+        If Flag_Checksumm_not_ok Or Not SerialPort1.IsOpen Then
             Pic_bx_Read_sucess.Image = My.Resources.Red_Cross
             tx_bx_current_prog_status.Text = "READ FAILED"
             tx_bx_current_prog_status.BackColor = Color.LightCoral

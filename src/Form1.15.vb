@@ -1,6 +1,9 @@
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
+    ' The columns of the txt data file and of the workbook
+    ReadOnly Data_column_names As String() = {"Date", "Time", "Activity", "Temperature 'C", "Humidity %", "Light Lux", "External mV", "Weight CH1 g", "Weight CH2 g"}
+
     '-------------------------------------------------------------
     'DATA Download (D): record frames until END or the count of the last status
     '-------------------------------------------------------------
@@ -102,7 +105,7 @@ Partial Public Class Form1
         My.Computer.FileSystem.CreateDirectory(act_sezession_folder_name_and_path)
         File_path_and_name = act_sezession_folder_name_and_path + "\" + Logger_id_kopie_for_file_str_gl + " " + Timestamp_Folder_in_use + ".txt"
 
-        Data_lines.AppendLine("Date;Time;Activity;Temperature 'C;Humidity %;Light Lux;External mV;Weight CH1 g;Weight CH2 g")
+        Data_lines.AppendLine(String.Join(";", Data_column_names))
         For Each Reading In Logger_data_struct
             Data_lines.AppendLine(Reading.Time_of_reading.ToString("dd\/MM\/yyyy;HH:mm:ss") & ";" & Reading.Activity_counts & ";" & _
                                   Reading.Temperature_deg_c.ToString("0.00") & ";" & Reading.Humidity_percent.ToString("0.0") & ";" & _
@@ -130,7 +133,7 @@ Partial Public Class Form1
         Dim Row_no As Integer = 1
         Dim Column_no As Integer
 
-        For Each Header_str As String In {"Date", "Time", "Activity", "Temperature 'C", "Humidity %", "Light Lux", "External mV", "Weight CH1 g", "Weight CH2 g"}
+        For Each Header_str As String In Data_column_names
             Column_no = Column_no + 1
             Excel_sheet.Cells(Row_no, Column_no).Value = Header_str
         Next
