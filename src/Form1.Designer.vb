@@ -985,11 +985,11 @@ Partial Class Form1
         Me.Mouse_weight_Dev5.Location = New System.Drawing.Point(689, 833)
         Me.Mouse_weight_Dev5.Name = "Mouse_weight_Dev5"
         Me.Mouse_weight_Dev5.RightToLeft = System.Windows.Forms.RightToLeft.Yes
-        InitializeComponentPart2()
-        InitializeComponentPart3()
-        InitializeComponentPart4()
-        InitializeComponentPart5()
-        InitializeComponentPart6()
-        InitializeComponentPart7()
+        InitializeStartAndOptionTabs()
+        InitializeConfigTabAndLog()
+        InitializeSerialTab()
+        InitializeDebugAndDownload()
+        InitializeLoggerData()
+        InitializeLayout()
     End Sub
 End Class

@@ -5,7 +5,7 @@ Partial Class Form1
     'Das Bearbeiten ist mit dem Windows Form-Designer möglich.  
     'Das Bearbeiten mit dem Code-Editor ist nicht möglich.
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart5()
+    Private Sub InitializeDebugAndDownload()
         Strange_B_Counter_bx.Size = New System.Drawing.Size(30, 20)
         Strange_B_Counter_bx.TabIndex = 200
         '

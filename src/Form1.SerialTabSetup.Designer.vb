@@ -5,7 +5,7 @@ Partial Class Form1
     'Das Bearbeiten ist mit dem Windows Form-Designer möglich.  
     'Das Bearbeiten mit dem Code-Editor ist nicht möglich.
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart4()
+    Private Sub InitializeSerialTab()
         '
         'Mouse_weight_Dev32
         '

@@ -9,7 +9,7 @@ Partial Public Class Form1
 #Region "AlriNix_Dialog"
 
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart6()
+    Private Sub InitializeLoggerData()
         '  
         ' Tx_bx_Log_data_duration
         '  
