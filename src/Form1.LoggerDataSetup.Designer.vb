@@ -1,8 +1,6 @@
 Imports System.IO.Ports
-Imports LogDataEnumerations
 Imports System.Runtime.InteropServices
 Imports System.Drawing.Printing
-Imports idleDetector
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
