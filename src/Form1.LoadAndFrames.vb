@@ -155,7 +155,7 @@ Partial Public Class Form1
         ' Invoke.
         Control.CheckForIllegalCrossThreadCalls = True
 
-        strProgVerz = System.Environment.CurrentDirectory.ToString
+        strProgVerz = System.Environment.CurrentDirectory
         strMyDokumentsVerz = My.Computer.FileSystem.SpecialDirectories.MyDocuments
 
         ' SelectedIndex must be set before SelectedItem is read, and the baud value must be known
@@ -428,18 +428,15 @@ Partial Public Class Form1
 
     Public Sub Extract_serial_number()
 
-        Dim intcount, zahler, device_counts As Long
+        Dim device_counts As Long
         Dim Rec_zahler, devicount As Long
 
         Dim Take_Syb As String
-        Dim scan_ende As Integer
 
 
         For Rec_zahler = 1 To 50
             Adress_beginn(Rec_zahler) = -1
         Next Rec_zahler
-
-        intcount = 1
 
         RAS232_reading_lengh = Maximum_data_length_int
 
@@ -467,10 +464,6 @@ Partial Public Class Form1
                     Serialnumber_bytes_gl(4) = CByte(Rec_data_time_grid_integer(device_counts + 10))
                     Serialnumber_bytes_gl(5) = CByte(Rec_data_time_grid_integer(device_counts + 12))
                     Serialnumber_bytes_gl(6) = CByte(Rec_data_time_grid_integer(device_counts + 14))
-                    Serialnumber_bytes_gl(0) = Serialnumber_bytes_gl(0)
-
-                Else
-                    Serialnumber_bytes_gl(0) = Serialnumber_bytes_gl(0)
 
                 End If
 
@@ -485,19 +478,15 @@ Partial Public Class Form1
         'gets logger time ans show in the boxed (lable 118 119 120)
         'mcu time is the sek+ inv, this must be calculated in date and time
 
-        Dim intcount, zahler As Long
         Dim Rec_zahler, devicount As Long
 
         Dim Take_Syb As String
 
-        Dim scan_ende As Integer
         Dim mcu_timestamp_label_byte(3) As Byte
 
         For Rec_zahler = 1 To 50
             Adress_beginn(Rec_zahler) = -1
         Next Rec_zahler
-
-        intcount = 1
 
         RAS232_reading_lengh = Maximum_data_length_int
 
@@ -514,8 +503,6 @@ Partial Public Class Form1
                 ' significant first.
                 If Take_Syb = Char_type_message_start_str_gl Then
 
-                    Dim b As Long = devicount + 1
-
                     mcu_timestamp_label_byte(0) = CByte(Rec_data_time_grid_integer(devicount + 1))
                     mcu_timestamp_label_byte(1) = CByte(Rec_data_time_grid_integer(devicount + 3))
                     mcu_timestamp_label_byte(2) = CByte(Rec_data_time_grid_integer(devicount + 5))
@@ -524,11 +511,8 @@ Partial Public Class Form1
                     ' The .0 factors make this Double arithmetic; Byte times an Integer literal
                     ' would overflow Int32 above 127 * 16777216. Example: bytes 0, 1, 0, 2 give
                     ' 65536 + 2 = 65538.
-                    Logger_timestamp_long = CLng(mcu_timestamp_label_byte(0) * 16777216.0 + mcu_timestamp_label_byte(1) * 65536.0 + mcu_timestamp_label_byte(2) * 256.0 + mcu_timestamp_label_byte(3) * 1.0)
-                    Logger_timestamp_long = Logger_timestamp_long
+                    Logger_timestamp_long = CLng(mcu_timestamp_label_byte(0) * 16777216.0 + mcu_timestamp_label_byte(1) * 65536.0 + mcu_timestamp_label_byte(2) * 256.0 + mcu_timestamp_label_byte(3))
 
-                Else
-                    mcu_timestamp_label_byte(0) = mcu_timestamp_label_byte(0)
                 End If
 
             End If
@@ -594,10 +578,9 @@ Partial Public Class Form1
         'the sended checksumm bytes.
 
 
-        Dim rec_byte_counter, checksumm, timestamp_seconds, inv_timestamp_seconds, crc_checksumm, timestamp_u32 As Int64
+        Dim rec_byte_counter, checksumm, crc_checksumm As Int64
         Dim crc_byte_counter As Int64
-        Dim checksumm_rec_sended As Int64
-        Dim scount, device_counts As Int64
+        Dim device_counts As Int64
 
         Flag_Checksumm_not_ok = False
 
@@ -632,13 +615,6 @@ Partial Public Class Form1
         ' Example: bytes 66 to 69 of 16, 2, 0, 0 give 16 + 2 * 256 = 528, which must equal the sum
         ' of bytes 1 to 65.
         crc_checksumm = Rec_data(66) + Rec_data(67) * 256.0 + Rec_data(68) * 65536.0 + Rec_data(69) * 16777216.0
-
-        scount = Rec_data(66)
-        Dim ccount As Int64 = scount + Rec_data(67) * 256.0
-        Dim fcount As Int64 = ccount + Rec_data(68) * 65536.0
-        Dim endcount As Int64 = fcount + Rec_data(69) * 16777216.0
-
-        timestamp_seconds = Rec_data(66) + Rec_data(67) * 256.0 + Rec_data(68) * 65536.0 + Rec_data(69) * 16777216.0
 
         Crc_bytes_to_summe_bx.Text = crc_checksumm
 
@@ -739,7 +715,7 @@ Partial Public Class Form1
         Dim buttom_Verz As String
         Dim bufferdatei_all_data As FileInfo
         Dim counter As Long
-        Dim Buffer_writer_all_data As StreamWriter
+        Dim Buffer_writer_all_data As StreamWriter = Nothing
         Dim Byfer_marker_long As Long
 
         Try
@@ -792,8 +768,6 @@ Partial Public Class Form1
             If Not Buffer_writer_all_data Is Nothing Then Buffer_writer_all_data.Close()
 
         End Try
-
-        Counter_write_errors = Counter_write_errors
 
     End Sub
 
