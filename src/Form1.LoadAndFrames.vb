@@ -159,7 +159,7 @@ Partial Public Class Form1
         strMyDokumentsVerz = My.Computer.FileSystem.SpecialDirectories.MyDocuments
 
         ' SelectedIndex must be set before SelectedItem is read, and the baud value must be known
-        ' before Set_port_serial_values runs at 183.
+        ' before Set_port_serial_values runs below.
         ComboBox_Baudrate.SelectedIndex = My.Settings.Baudrate_Index  'settings 1 = 9600
         Baudrate_rate_from_combo_box = ComboBox_Baudrate.SelectedItem
 
@@ -201,7 +201,7 @@ Partial Public Class Form1
         End Try
 
         ' Needs Port_no_from_aviable_list and Baudrate_rate_from_combo_box already set. The port
-        ' object made at 175 is replaced here.
+        ' object made above is replaced here.
         Call Set_port_serial_values() ' init serial port after load
 
         ComboBox_Ports_aviable.SelectedText = Port_no_from_aviable_list
@@ -606,7 +606,7 @@ Partial Public Class Form1
 
 
         ' Byte 2 is the device number; only 1 to 45 is accepted.
-        If Rec_data(2) < 1 Or Rec_data(2) > 45 Then
+        If Rec_data(2) < 1 Or Rec_data(2) > N_Devices Then
             Flag_Checksumm_not_ok = True
             rec_byte_counter = 4
         Else
