@@ -101,9 +101,9 @@ Partial Public Class Form1
         Dim Data_lines As New System.Text.StringBuilder
 
         Timestamp_Folder_in_use = Now.ToString("yyyy-MM-dd HH-mm-ss")
-        act_sezession_folder_name_and_path = strMyDokumentsVerz + "\alrinix\" + Logger_id_kopie_for_file_str_gl + " " + Timestamp_Folder_in_use
-        My.Computer.FileSystem.CreateDirectory(act_sezession_folder_name_and_path)
-        File_path_and_name = act_sezession_folder_name_and_path + "\" + Logger_id_kopie_for_file_str_gl + " " + Timestamp_Folder_in_use + ".txt"
+        act_session_folder_name_and_path = strMyDokumentsVerz + "\alrinix\" + Logger_id_kopie_for_file_str_gl + " " + Timestamp_Folder_in_use
+        My.Computer.FileSystem.CreateDirectory(act_session_folder_name_and_path)
+        File_path_and_name = act_session_folder_name_and_path + "\" + Logger_id_kopie_for_file_str_gl + " " + Timestamp_Folder_in_use + ".txt"
 
         Data_lines.AppendLine(String.Join(";", Data_column_names))
         For Each Reading In Logger_data_struct
@@ -118,7 +118,7 @@ Partial Public Class Form1
         all_secunde_after_log_start = (Now - Date_of_clock_value(Logger_log_start_clock_gl)).TotalSeconds
         Gesamtinervalle_events = Logger_data_struct.Length
         Call Write_rec_RS232_buffer_in_file()
-        Write_log_box_and_file("All Data file: " + act_sezession_folder_name_and_path + "\All Data " + Timestamp_Folder_in_use + ".txt" + vbNewLine)
+        Write_log_box_and_file("All Data file: " + act_session_folder_name_and_path + "\All Data " + Timestamp_Folder_in_use + ".txt" + vbNewLine)
 
         If ch_bx_create_excel_file.Checked Then Call Write_excel_workbook(System.IO.Path.ChangeExtension(File_path_and_name, ".xls"))
 

@@ -6,7 +6,7 @@ Partial Public Class Form1
 
     ''' <summary>
     ''' Polls the receive text until all three strings appear or the loop count runs out. With
-    ''' Wait_time_int = 100 and Loops_int = 5 it checks 6 times (abc 0 to 5) and waits about 600 ms
+    ''' Wait_time_int = 100 and Loops_int = 5 it checks 6 times (pass_no 0 to 5) and waits about 600 ms
     ''' in all. Returns False on timeout.
     ''' </summary>
     Public Function Function_Wait_for_few_diffrent_strings(ByRef Wait_time_int As Integer, _
@@ -18,7 +18,7 @@ Partial Public Class Form1
                                                  Optional ByRef Fail_message_str As String = "Fail", _
                                                  Optional ByRef Success_message_str As String = "OK") As Boolean
 
-        Dim abc As Integer
+        Dim pass_no As Integer
         Dim Help_string0 As String
         Dim Help_string1 As String
         Dim Help_string2 As String
@@ -78,7 +78,7 @@ Partial Public Class Form1
 
                 Exit Do
 
-            ElseIf abc >= Loops_int Then
+            ElseIf pass_no >= Loops_int Then
                 If show_msg_box_str = "YES" Then MsgBox(Fail_message_str + " :(")
 
                 Exit Do
@@ -86,7 +86,7 @@ Partial Public Class Form1
 
             End If
 
-            abc = abc + 1
+            pass_no = pass_no + 1
             WaitOnGUI_mS(Wait_time_int)
         Loop
 
@@ -334,13 +334,13 @@ Partial Public Class Form1
 
     Public Sub Errase_ziehl_arrays()
 
-        Dim abc As Integer
+        Dim index_no As Integer
 
         ' Zielarray_str and Zielarray_int_glo must each hold at least 223 elements (indices 0 to
         ' 222).
-        For abc = 0 To 222
-            Zielarray_str(abc) = Nothing
-            Zielarray_int_glo(abc) = 0
+        For index_no = 0 To 222
+            Zielarray_str(index_no) = Nothing
+            Zielarray_int_glo(index_no) = 0
         Next
 
     End Sub
@@ -428,8 +428,8 @@ Partial Public Class Form1
 
     Public Sub Extract_serial_number()
 
-        Dim device_counts As Long
-        Dim Rec_zahler, devicount As Long
+        Dim next_byte_no As Long
+        Dim Rec_zahler, byte_no As Long
 
         Dim Take_Syb As String
 
@@ -442,28 +442,28 @@ Partial Public Class Form1
 
         ' Reads up to index Maximum_data_length_int + 15, so Rec_data_time_grid_integer must be
         ' that much longer than the scanned range.
-        For devicount = 1 To RAS232_reading_lengh
+        For byte_no = 1 To RAS232_reading_lengh
 
-            If Rec_data_time_grid_integer(devicount) <> 0 Then
+            If Rec_data_time_grid_integer(byte_no) <> 0 Then
 
                 Char_type_message_start_str_gl = "#"
-                Take_Syb = Convert.ToChar(Convert.ToInt16(Rec_data_time_grid_integer(devicount)))
+                Take_Syb = Convert.ToChar(Convert.ToInt16(Rec_data_time_grid_integer(byte_no)))
 
                 ' Marks a serial number block. The seven bytes sit at every second position from
                 ' marker + 3 to marker + 15. A later marker in the buffer overwrites an earlier
                 ' one.
                 If Take_Syb = Char_type_message_start_str_gl Then
 
-                    device_counts = devicount + 1
+                    next_byte_no = byte_no + 1
 
                     ' CByte throws OverflowException for values outside 0 to 255.
-                    Serialnumber_bytes_gl(0) = CByte(Rec_data_time_grid_integer(device_counts + 2))
-                    Serialnumber_bytes_gl(1) = CByte(Rec_data_time_grid_integer(device_counts + 4))
-                    Serialnumber_bytes_gl(2) = CByte(Rec_data_time_grid_integer(device_counts + 6))
-                    Serialnumber_bytes_gl(3) = CByte(Rec_data_time_grid_integer(device_counts + 8))
-                    Serialnumber_bytes_gl(4) = CByte(Rec_data_time_grid_integer(device_counts + 10))
-                    Serialnumber_bytes_gl(5) = CByte(Rec_data_time_grid_integer(device_counts + 12))
-                    Serialnumber_bytes_gl(6) = CByte(Rec_data_time_grid_integer(device_counts + 14))
+                    Serialnumber_bytes_gl(0) = CByte(Rec_data_time_grid_integer(next_byte_no + 2))
+                    Serialnumber_bytes_gl(1) = CByte(Rec_data_time_grid_integer(next_byte_no + 4))
+                    Serialnumber_bytes_gl(2) = CByte(Rec_data_time_grid_integer(next_byte_no + 6))
+                    Serialnumber_bytes_gl(3) = CByte(Rec_data_time_grid_integer(next_byte_no + 8))
+                    Serialnumber_bytes_gl(4) = CByte(Rec_data_time_grid_integer(next_byte_no + 10))
+                    Serialnumber_bytes_gl(5) = CByte(Rec_data_time_grid_integer(next_byte_no + 12))
+                    Serialnumber_bytes_gl(6) = CByte(Rec_data_time_grid_integer(next_byte_no + 14))
 
                 End If
 
@@ -478,7 +478,7 @@ Partial Public Class Form1
         'gets logger time ans show in the boxed (lable 118 119 120)
         'mcu time is the sek+ inv, this must be calculated in date and time
 
-        Dim Rec_zahler, devicount As Long
+        Dim Rec_zahler, byte_no As Long
 
         Dim Take_Syb As String
 
@@ -491,22 +491,22 @@ Partial Public Class Form1
         RAS232_reading_lengh = Maximum_data_length_int
 
 
-        For devicount = 1 To RAS232_reading_lengh
+        For byte_no = 1 To RAS232_reading_lengh
 
-            If Rec_data_time_grid_integer(devicount) <> 0 Then
+            If Rec_data_time_grid_integer(byte_no) <> 0 Then
 
                 Char_type_message_start_str_gl = "@"
 
-                Take_Syb = Convert.ToChar(Convert.ToInt16(Rec_data_time_grid_integer(devicount)))
+                Take_Syb = Convert.ToChar(Convert.ToInt16(Rec_data_time_grid_integer(byte_no)))
 
                 ' Marks a timestamp block. Four bytes follow at marker + 1, + 3, + 5 and + 7, most
                 ' significant first.
                 If Take_Syb = Char_type_message_start_str_gl Then
 
-                    mcu_timestamp_label_byte(0) = CByte(Rec_data_time_grid_integer(devicount + 1))
-                    mcu_timestamp_label_byte(1) = CByte(Rec_data_time_grid_integer(devicount + 3))
-                    mcu_timestamp_label_byte(2) = CByte(Rec_data_time_grid_integer(devicount + 5))
-                    mcu_timestamp_label_byte(3) = CByte(Rec_data_time_grid_integer(devicount + 7))
+                    mcu_timestamp_label_byte(0) = CByte(Rec_data_time_grid_integer(byte_no + 1))
+                    mcu_timestamp_label_byte(1) = CByte(Rec_data_time_grid_integer(byte_no + 3))
+                    mcu_timestamp_label_byte(2) = CByte(Rec_data_time_grid_integer(byte_no + 5))
+                    mcu_timestamp_label_byte(3) = CByte(Rec_data_time_grid_integer(byte_no + 7))
 
                     ' The .0 factors make this Double arithmetic; Byte times an Integer literal
                     ' would overflow Int32 above 127 * 16777216. Example: bytes 0, 1, 0, 2 give
@@ -578,9 +578,9 @@ Partial Public Class Form1
         'the sended checksumm bytes.
 
 
-        Dim rec_byte_counter, checksumm, crc_checksumm As Int64
+        Dim error_code, checksumm, crc_checksumm As Int64
         Dim crc_byte_counter As Int64
-        Dim device_counts As Int64
+        Dim byte_no As Int64
 
         Flag_Checksumm_not_ok = False
 
@@ -595,12 +595,12 @@ Partial Public Class Form1
         Crc_summe_bx.Text = checksumm
         Crc_bytes_bx.Text = "LSB-MSB: " & Rec_data(66) & " / " & Rec_data(67) & " / " & Rec_data(68) & " / " & Rec_data(69)
 
-        rec_byte_counter = 0
+        error_code = 0
 
         ' 123 and 125 are the codes of "{" and "}", the expected first and last frame bytes.
         If Rec_data(1) <> 123 Or Rec_data(70) <> 125 Then
             Flag_Checksumm_not_ok = True
-            rec_byte_counter = 1
+            error_code = 1
         Else
         End If
 
@@ -608,7 +608,7 @@ Partial Public Class Form1
         ' Byte 2 is the device number; only 1 to 45 is accepted.
         If Rec_data(2) < 1 Or Rec_data(2) > N_Devices Then
             Flag_Checksumm_not_ok = True
-            rec_byte_counter = 4
+            error_code = 4
         Else
         End If
 
@@ -620,20 +620,20 @@ Partial Public Class Form1
 
         If crc_checksumm <> checksumm Then
             Flag_Checksumm_not_ok = True
-            rec_byte_counter = 2
+            error_code = 2
             Counter_Checksumm_not_ok = Counter_Checksumm_not_ok + 1
         Else
-            Flag_Checksumm_not_ok = rec_byte_counter <> 0
+            Flag_Checksumm_not_ok = error_code <> 0
             Counter_Checksumm_ok = Counter_Checksumm_ok + 1
         End If
 
         'check -1
 
 
-        For device_counts = 1 To 70
+        For byte_no = 1 To 70
             ' Any -1 among the 70 bytes marks the frame bad.
-            If Rec_data(device_counts) = -1 Then
-                rec_byte_counter = 8
+            If Rec_data(byte_no) = -1 Then
+                error_code = 8
 
                 Flag_Checksumm_not_ok = True
             End If
@@ -641,7 +641,7 @@ Partial Public Class Form1
 
         ' Each later check overwrites the code, so the shown reason follows the priority -1, then
         ' CRC, then device number, then brackets.
-        Select Case rec_byte_counter
+        Select Case error_code
 
 
             Case 0
@@ -662,7 +662,7 @@ Partial Public Class Form1
 
         End Select
 
-        If rec_byte_counter <> 0 Then
+        If error_code <> 0 Then
 
             Counter_crc_errors_bx.Text = Counter_Checksumm_not_ok
 
@@ -712,16 +712,16 @@ Partial Public Class Form1
     Public Sub Write_rec_RS232_buffer_in_file()
 
         Dim counter_counts_70_byte_value As Long
-        Dim buttom_Verz As String
+        Dim All_data_file_path As String
         Dim bufferdatei_all_data As FileInfo
         Dim counter As Long
         Dim Buffer_writer_all_data As StreamWriter = Nothing
-        Dim Byfer_marker_long As Long
+        Dim Frame_length_long As Long
 
         Try
 
             str_Filename_in_use_all_data = "All Data " + Timestamp_Folder_in_use + ".txt"
-            Str_Folder_curr_in_use = act_sezession_folder_name_and_path
+            Str_Folder_curr_in_use = act_session_folder_name_and_path
             File_path_and_name_all_data = str_Filename_in_use_all_data
 
             ' OpenOrCreate followed by Close only makes sure the file exists before AppendText
@@ -729,8 +729,8 @@ Partial Public Class Form1
             FileStream1_all_data = File.Open(Str_Folder_curr_in_use + "\" + File_path_and_name_all_data, FileMode.OpenOrCreate)
             FileStream1_all_data.Close()
 
-            buttom_Verz = Str_Folder_curr_in_use & "\" & File_path_and_name_all_data
-            bufferdatei_all_data = New FileInfo(buttom_Verz)
+            All_data_file_path = Str_Folder_curr_in_use & "\" & File_path_and_name_all_data
+            bufferdatei_all_data = New FileInfo(All_data_file_path)
 
             Buffer_writer_all_data = bufferdatei_all_data.AppendText
 
@@ -739,14 +739,14 @@ Partial Public Class Form1
 
             Buffer_writer_all_data.Write(Environment.NewLine)
 
-            Byfer_marker_long = 70
+            Frame_length_long = 70
 
             For counter = 1 To RAS232_reading_lengh
 
                 Buffer_writer_all_data.Write(RS232_reading_array_glob_b(counter) & " ")
                 counter_counts_70_byte_value = counter_counts_70_byte_value + 1
                 ' Starts a new line every 70 positions, one frame per line.
-                If counter_counts_70_byte_value = Byfer_marker_long Then
+                If counter_counts_70_byte_value = Frame_length_long Then
 
                     Buffer_writer_all_data.Write(Environment.NewLine)
 

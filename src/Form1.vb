@@ -344,11 +344,6 @@ Partial Public Class Form1
 
     Dim Logger_id_kopie_for_file_str_gl As String
 
-    ''' <summary>
-    ''' act_session_* and act_sezession_* (declared further down) are four separate fields. Writing
-    ''' one pair does not change the other, so every reader must use the same spelling as the
-    ''' writer.
-    ''' </summary>
     Dim act_session_folder_name_and_path As String
     Dim act_session_folder_name_and_path_update As String
 
@@ -600,9 +595,6 @@ Partial Public Class Form1
     Dim Counter_detect_aktiv_devices As Integer
 
     Dim strMyDokumentsVerz As String
-
-    Dim act_sezession_folder_name_and_path As String
-    Dim act_sezession_folder_name_and_path_update As String
 
     Dim Time_format As Long
 

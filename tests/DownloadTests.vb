@@ -32,7 +32,7 @@ Public Class DownloadTests
             Assert.Equal(Data_lines(1).Split(";"c)(2), Workbook_lines(1).Split(vbTab)(2))
             Assert.Equal("Chart: B1:I" & Data_lines.Length, Workbook_lines.Last())
             Assert.Equal((Data_lines.Length - 1) & " Readings", Main_form.N_download_label.Text)
-            Dim Frame_lines As String() = File.ReadAllLines(Form_field(Main_form, "act_sezession_folder_name_and_path") + "\" + Form_field(Main_form, "File_path_and_name_all_data"))
+            Dim Frame_lines As String() = File.ReadAllLines(Form_field(Main_form, "act_session_folder_name_and_path") + "\" + Form_field(Main_form, "File_path_and_name_all_data"))
             Assert.Equal(Data_lines.Length - 1, Frame_lines.Count(Function(Frame_line) Frame_line.StartsWith("123 1 ") And Frame_line.EndsWith(" 125 ")))
 
             Click(Main_form.Button2)
