@@ -44,10 +44,6 @@ Partial Public Class Form1
         Empfang_string = Empfang_string + Received_str
     End Sub
 
-    Public Sub Return_to_0_for_Function()
-        Call refresh_box_receive()
-    End Sub
-
     ' Sets bit n, counting from 1: bits 1, 2 and 3 together give 7.
     Public Function Bit_Setze_Bit_Byte(ByVal Value_byte As Byte, ByVal Bit_no As Integer) As Byte
         Return CByte(Value_byte Or (1 << (Bit_no - 1)))

@@ -55,7 +55,7 @@ Partial Public Class Form1
 loop_anfang:
 
         ' Runs through Invoke so the call happens on the GUI thread before each new check.
-        Me.Invoke(New VoidHandler(AddressOf Return_to_0_for_Function))
+        Me.Invoke(New VoidHandler(AddressOf refresh_box_receive))
 
         ' An empty Empfang_string skips the loop body, so empty received data counts as no match
         ' and goes on to the wait.
