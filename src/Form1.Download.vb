@@ -118,7 +118,7 @@ Partial Public Class Form1
         all_secunde_after_log_start = (Now - Date_of_clock_value(Logger_log_start_clock_gl)).TotalSeconds
         Gesamtinervalle_events = Logger_data_struct.Length
         Call Write_rec_RS232_buffer_in_file()
-        Write_log_box_and_file("All Data file: " + act_session_folder_name_and_path + "\All Data " + Timestamp_Folder_in_use + ".txt" + vbNewLine)
+        Write_log_box_and_file("All Data file: " + Str_Folder_curr_in_use + "\" + File_path_and_name_all_data + vbNewLine)
 
         If ch_bx_create_excel_file.Checked Then Call Write_excel_workbook(System.IO.Path.ChangeExtension(File_path_and_name, ".xls"))
 
